@@ -20,6 +20,14 @@ Public Class formNotepad
     End Sub
 
     ''' <summary>
+    ''' 창 크기 변경시 메뉴 아래의 영역을 텍스트박스로 채움
+    ''' </summary>
+    Private Sub Form1_Resize(sender As Object, e As EventArgs)
+        NotepadSize = New Size(Me.ClientSize.Width, Me.ClientSize.Height - richNotepad.Top)
+        richNotepad.Size = NotepadSize
+    End Sub
+
+    ''' <summary>
     ''' 메뉴(/편집)를 여는 경우 해당 메뉴 사용 가능여부 체크 이벤트
     ''' </summary>
     Private Sub 파일FToolStripMenuItem_DropDownOpening(sender As Object, e As EventArgs) Handles 파일FToolStripMenuItem.DropDownOpening
@@ -49,6 +57,8 @@ Public Class formNotepad
         ' Back to the untitled marker so the next Save asks for a file name.
         CurrentFile = "*.txt"
         richNotepad.Text = ""
+        ' Clearing a box that is already empty raises no TextChanged, so the state is reset here too.
+        IsEdited = MyEdited.NotEdited
     End Sub
 
     ''' <summary>
@@ -61,8 +71,6 @@ Public Class formNotepad
                 MyOtherSave()
             End If
         End If
-        ' Set before the file is read, so filling the box from the file does not count as an edit.
-        IsEdited = MyEdited.OpenFile
 
         '파일 오픈 변수 선언
         Dim myOpenFile As New OpenFileDialog
@@ -87,8 +95,14 @@ Public Class formNotepad
             '파일 열기 이벤트
             myReadFile = New System.IO.StreamReader(CurrentFile, System.Text.Encoding.Default)
 
+            ' Set just before the file is read, so filling the box from the file does not count as an
+            ' edit and a cancelled dialog leaves the state as it was.
+            IsEdited = MyEdited.OpenFile
+
             '메모장에 읽은 문자열 대입
             richNotepad.Text = myReadFile.ReadToEnd()
+            ' Text equal to the box's raises no TextChanged, so the state is reset here too.
+            IsEdited = MyEdited.NotEdited
 
             '파일 닫기
             myReadFile.Close()
