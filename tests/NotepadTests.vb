@@ -70,10 +70,15 @@ Public Class NotepadTests
         Return CType(Menu(menuName).DropDownItems.Cast(Of ToolStripItem)().First(Function(i) i.Text.StartsWith(name)), ToolStripMenuItem)
     End Function
 
-    ''' <summary>Opens the menu, which sets the items' states, and clicks the item.</summary>
-    Private Sub Click(menuName As String, name As String)
+    ''' <summary>Opens and closes the menu, which sets the items' states.</summary>
+    Private Sub OpenMenu(menuName As String)
         Menu(menuName).ShowDropDown()
         Menu(menuName).HideDropDown()
+    End Sub
+
+    ''' <summary>Opens the menu and clicks the item.</summary>
+    Private Sub Click(menuName As String, name As String)
+        OpenMenu(menuName)
         Item(menuName, name).PerformClick()
     End Sub
 
@@ -299,17 +304,14 @@ Public Class NotepadTests
         Assert.True(Item("편집", "붙여넣기").Enabled)
         TypeText("abc")
         Box.Select(0, 1)
-        Menu("편집").ShowDropDown()
-        Menu("편집").HideDropDown()
+        OpenMenu("편집")
         For Each name In {"실행 취소", "잘라내기", "복사", "삭제", "찾기", "다음 찾기"}
             Assert.True(Item("편집", name).Enabled, name)
         Next
         Assert.False(Item("편집", "바꾸기").Enabled)
-        Menu("파일").ShowDropDown()
-        Menu("파일").HideDropDown()
+        OpenMenu("파일")
         Assert.False(Item("파일", "페이지 설정").Enabled)
-        Menu("보기").ShowDropDown()
-        Menu("보기").HideDropDown()
+        OpenMenu("보기")
         Assert.False(Item("보기", "상태 표시줄").Enabled)
     End Sub
 
