@@ -16,13 +16,13 @@ Public Class formNotepad
 
     Public Sub New()
         InitializeComponent()
-        AddHandler Me.Resize, AddressOf Form1_Resize
+        AddHandler Me.Resize, AddressOf formNotepad_Resize
     End Sub
 
     ''' <summary>
     ''' 창 크기 변경시 메뉴 아래의 영역을 텍스트박스로 채움
     ''' </summary>
-    Private Sub Form1_Resize(sender As Object, e As EventArgs)
+    Private Sub formNotepad_Resize(sender As Object, e As EventArgs)
         NotepadSize = New Size(Me.ClientSize.Width, Me.ClientSize.Height - richNotepad.Top)
         richNotepad.Size = NotepadSize
     End Sub
